@@ -1,0 +1,3 @@
+Public Class Instrucciones_basicas
+
+End Class
