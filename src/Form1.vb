@@ -1,7 +1,8 @@
 Public Class Form1
     ''' <summary>
     ''' Guards the result handling in Timer1_Tick. It is cleared while the two files are read,
-    ''' copied and deleted, and set back in each of the six matched branches.
+    ''' copied and deleted, and set back once the result is handled, so that a text matching no
+    ''' exercise leaves the files for a later tick.
     ''' </summary>
     Dim entre As Boolean = True
     ''' <summary>
@@ -130,6 +131,7 @@ Public Class Form1
                 entre = True
                 Registro_ejercicio_6.Show()
             End If
+            entre = True
         End If
         ComboBox2.Items.Clear()
         Dim port As String
