@@ -43,9 +43,9 @@ Public Class Form1
     End Sub
 
     Private Sub VerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VerToolStripMenuItem.Click
-        ' Also bound to F1 in the designer. The help file path is absolute, not relative to the
-        ' program folder.
-        Shell("explorer.exe root=C:\Program Files\SILAPH3D\Ayuda de SILAPH 3D.chm", vbNormalFocus)
+        ' Also bound to F1 in the designer. The help file is looked for in the program folder, and
+        ' its path, which holds spaces, is quoted.
+        Shell("explorer.exe """ & IO.Path.Combine(My.Application.Info.DirectoryPath, "Ayuda de SILAPH 3D.chm") & """", vbNormalFocus)
     End Sub
 
     Private Sub AcercaDeSILAPH3DToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcercaDeSILAPH3DToolStripMenuItem.Click

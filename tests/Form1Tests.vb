@@ -77,7 +77,8 @@ Public Class Form1Tests
         Dim registro = Path.Combine(Carpeta, "ayuda.log")
         Environment.SetEnvironmentVariable("SILAPH3D_AYUDA_LOG", registro)
         Menú(Principal(), "Ayuda", "Ver la Ayuda")
-        Esperar(Function() File.Exists(registro) AndAlso File.ReadAllText(registro).Contains("Ayuda de SILAPH 3D.chm"))
+        Dim ayuda = Path.Combine(Path.GetDirectoryName(GetType(Form1).Assembly.Location), "Ayuda de SILAPH 3D.chm")
+        Esperar(Function() File.Exists(registro) AndAlso File.ReadAllText(registro).EndsWith(": " & ayuda & vbLf))
     End Sub
 
     <Fact>
