@@ -142,10 +142,12 @@ Public Class Form1
         ' ComboBox2.
         Dim ports() As String = IO.Ports.SerialPort.GetPortNames
         Dim det As String
+        ' The indicator goes red first, so that it is red with no ports at all as well.
+        CheckBox1.Checked = False
+        CheckBox1.ForeColor = Color.Red
         For Each det In ports
             ' The indicator goes green only when the port shown in ComboBox2 is among the present
-            ' ports. With no ports at all the loop body never runs, and the check box keeps its
-            ' previous state.
+            ' ports.
             If det = ComboBox2.Text Then
                 CheckBox1.Checked = True
                 CheckBox1.ForeColor = Color.Green
