@@ -164,26 +164,25 @@ Public Class Form1
         ' CheckBox1 has AutoCheck off, so only Timer1_Tick sets this state; the user cannot tick
         ' it by hand.
         If CheckBox1.CheckState = CheckState.Checked Then
-            Dim pid
             ' These strings must match the ComboBox1 items in the designer. A text that matches
             ' none launches nothing.
             If ComboBox1.Text = "Ejercicio 1" Then
-                pid = Shell("Nivel1.exe", vbNormalFocus)
+                Shell("Nivel1.exe", vbNormalFocus)
             End If
             If ComboBox1.Text = "Ejercicio 2" Then
-                pid = Shell("Nivel2.exe", vbNormalFocus)
+                Shell("Nivel2.exe", vbNormalFocus)
             End If
             If ComboBox1.Text = "Ejercicio 3" Then
-                pid = Shell("Nivel3.exe", vbNormalFocus)
+                Shell("Nivel3.exe", vbNormalFocus)
             End If
             If ComboBox1.Text = "Ejercicio 4" Then
-                pid = Shell("Nivel4.exe", vbNormalFocus)
+                Shell("Nivel4.exe", vbNormalFocus)
             End If
             If ComboBox1.Text = "Ejercicio 5" Then
-                pid = Shell("Nivel5.exe", vbNormalFocus)
+                Shell("Nivel5.exe", vbNormalFocus)
             End If
             If ComboBox1.Text = "Ejercicio 6" Then
-                pid = Shell("Nivel6.exe", vbNormalFocus)
+                Shell("Nivel6.exe", vbNormalFocus)
             End If
 
         Else

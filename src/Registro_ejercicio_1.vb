@@ -5,9 +5,7 @@ Public Class Registro_ejercicio_1
         ' tiempo1.txt must exist in the current directory, or opening throws; only its first line
         ' is read as the time.
         objReader2 = My.Computer.FileSystem.OpenTextFileReader("tiempo1.txt")
-        Dim nombre1 As String
-        nombre1 = objReader2.ReadLine
-        TextBox3.Text = nombre1
+        TextBox3.Text = objReader2.ReadLine
         objReader2.Close()
     End Sub
 

@@ -9,8 +9,7 @@ Public Class Registro_ejercicio_5
         objetoreader = My.Computer.FileSystem.OpenTextFileReader("tiempo1.txt")
 
         'LEEMOS EL FICHERO----------------------------------------------------
-        Dim tiempo As String = objetoreader.ReadLine()
-        TextBox3.Text = tiempo
+        TextBox3.Text = objetoreader.ReadLine()
 
         objetoreader.Close()
     End Sub
