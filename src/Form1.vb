@@ -152,9 +152,6 @@ Public Class Form1
                 CheckBox1.Checked = True
                 CheckBox1.ForeColor = Color.Green
                 Exit For
-            Else
-                CheckBox1.Checked = False
-                CheckBox1.ForeColor = Color.Red
             End If
         Next
     End Sub
